@@ -1,0 +1,14 @@
+using Microsoft.Dexterity.Bridge;
+using System.Diagnostics.CodeAnalysis;
+using Dynamics = Microsoft.Dexterity.Applications.Dynamics;
+
+namespace Microsoft.Dexterity.Applications {
+    namespace EzBankReconciliationDictionary {
+
+        public partial class TwoSetupWizardForm {
+            public partial class FormFunctions {
+                protected internal FormFunctions() {}
+                }
+        }
+    }
+}

@@ -1,0 +1,9 @@
+namespace ezBankRecFileFormatter
+{
+	public class ComplexModel
+	{
+		public ComplexType Deposits { get; set; }
+		public ComplexType Payments { get; set; }
+		public int SourceColumn { get; set; }
+	}
+}

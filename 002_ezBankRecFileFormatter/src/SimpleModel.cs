@@ -1,0 +1,7 @@
+namespace ezBankRecFileFormatter
+{
+	public class SimpleModel
+	{
+		public SimpleType SimpleType { get; set; }
+	}
+}
