@@ -25,8 +25,8 @@ dlls=$(ls tests/*/bin/Release/net48/*.Tests.dll)
 xvfb-run -a mono "$runner" $dlls -noappdomain -parallel none | tee tests/results/xunit.log
 rc=${PIPESTATUS[0]}
 [ -n "$stop" ] && $stop
-total=$(grep -E '^\s*(GRAND TOTAL|[^ ].*\.Tests)\s+[0-9]+' tests/results/xunit.log | tail -1 | awk '{print $(NF-4), $(NF-3), $(NF-2), $(NF-1)}')
-read -r t e f s <<<"$total"
-echo "$(( ${t:-0} - ${f:-0} - ${s:-0} )) passed, $(( ${f:-0} + ${e:-0} )) failed" > tests/results/summary.txt
+grep -oE 'Total: [0-9]+, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+' tests/results/xunit.log \
+  | awk -F'[:,] *' '{t+=$2; e+=$4; f+=$6; s+=$8} END {print t-f-s " passed, " f+e " failed"}' > tests/results/summary.txt
+[ -s tests/results/summary.txt ] || echo "0 passed, 1 failed" > tests/results/summary.txt
 cat tests/results/summary.txt
 exit $rc
