@@ -39,7 +39,7 @@ Partial Public Class CompanyDataDataContext
     End Function
     
     Public Function existsToleranceSetup(ByVal trxType As String) As Boolean
-        Dim rows1 As Integer = (From t As TWO_Tolerances_MSTR In Me.TWO_Tolerances_MSTRs.Where(Function(t) t.TRXTYPESTRING = trxType.Trim).Select(Function(t) t.TRXTYPESTRING).Take(1)).Count
+        Dim rows1 As Integer = (From t As String In Me.TWO_Tolerances_MSTRs.Where(Function(t) t.TRXTYPESTRING = trxType.Trim).Select(Function(t) t.TRXTYPESTRING).Take(1)).Count
         If (rows1 > 0) Then
             Return True
         Else
