@@ -23,7 +23,7 @@ namespace Microsoft.Dexterity.Applications {
                 }
 
                 if (!Disposed_) {
-                    global::Microsoft.Dexterity.Bridge.Dictionary.Instance.Forms.Remove(global::Microsoft.Dexterity.Bridge.Dictionary.Instance.Forms["TWO_Setup_Wizard"]);
+                    root.Dictionary.Forms.Remove(root.Dictionary.Forms["TWO_Setup_Wizard"]);
                     Disposed_ = true;
                     instance = null;
                 }
@@ -38,7 +38,7 @@ namespace Microsoft.Dexterity.Applications {
             public FormTables Tables { get { return tables; } }
             public FormCommands Commands { get { return commands; } }
             
-            protected TwoSetupWizardForm():base(Dictionary.Instance.Forms["TWO_Setup_Wizard"]) {}
+            protected TwoSetupWizardForm():base(root.Dictionary.Forms["TWO_Setup_Wizard"]) {}
             
             internal static TwoSetupWizardForm Instance {
                 get {

@@ -2,7 +2,6 @@ using Microsoft.Dexterity.Bridge;
 using System;
 using System.Collections.Generic;
 using System.Diagnostics.CodeAnalysis;
-using Dynamics = Microsoft.Dexterity.Applications.Dynamics;
 
 namespace Microsoft.Dexterity.Applications {
     namespace EzBankReconciliationDictionary {
@@ -18,7 +17,7 @@ namespace Microsoft.Dexterity.Applications {
                 public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, AttachType.Before); } remove {RemoveEventHandler(value); }    }
                 public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, AttachType.After); } remove {RemoveEventHandler(value); }    }
                 
-                protected override Script WrappedScript { get { return Dictionary.Instance.Forms["TWO_Setup_Wizard"].Procedures["OPEN"]; } }
+                protected override Script WrappedScript { get { return root.Dictionary.Forms["TWO_Setup_Wizard"].Procedures["OPEN"]; } }
 
                 [SuppressMessage("Microsoft.Design", "CA1720")]
                 [CLSCompliant(false)]

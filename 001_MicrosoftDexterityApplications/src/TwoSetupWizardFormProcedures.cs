@@ -1,6 +1,5 @@
 using Microsoft.Dexterity.Bridge;
 using System.Diagnostics.CodeAnalysis;
-using Dynamics = Microsoft.Dexterity.Applications.Dynamics;
 
 namespace Microsoft.Dexterity.Applications {
     namespace EzBankReconciliationDictionary {

@@ -26,7 +26,7 @@ namespace Microsoft.Dexterity.Applications
 }
 #pragma warning disable 1591
 
-namespace Microsoft.Dexterity.Applications {
+namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
     internal class root {
         public static Microsoft.Dexterity.Bridge.DictionaryRoot Dictionary;
         private root() {

@@ -185,7 +185,7 @@ namespace ezBankRecFileFormatter
 				{
 					//Simple
 					decimal tmp = Common.ToNumeric(record[imp.SimpleModel.SimpleType.SourceColumn - 1]);
-					if(tmp < 0 && imp.SimpleModel.SimpleType.Negatives == Messages.PaymentsTag)
+					if((tmp < 0) == (imp.SimpleModel.SimpleType.Negatives == Messages.PaymentsTag))
 					{
 						dest_record.PaymentAmount = Math.Abs(tmp).ToString();
 						dest_record.DepositAmount = "0";

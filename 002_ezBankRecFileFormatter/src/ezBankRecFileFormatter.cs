@@ -1,9 +1,9 @@
-using TWXml = TheWorldOnLine.Xml;
-using DRAVONIX = TheWorldOnLine.Exceptions;
-using TheWorldOnLine.Shared;
-using TheWorldOnLine.FileProcessing;
+using TWXml = EvtaNex.Xml;
+using DRAVONIX = DRAVONIX.Exceptions;
+using EvtaNex.Shared;
+using EvtaNex.FileIO;
 using ezBankRecFileFormatter.Shared;
-using TheWorldOnLine.ConfigProcessing;
+using EvtaNex.ConfigProcessing;
 
 #pragma warning disable 
 

@@ -26,7 +26,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             if (managedResources) {
                 // Dispose of managed resources.
                 if (!Disposed_) {
-                    Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.DictionaryResources.Forms.Remove(Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.DictionaryResources.Forms["ECR_User_Access"]);
+                    root.Dictionary.Forms.Remove(root.Dictionary.Forms["ECR_User_Access"]);
                     // Remember that we are disposed
                     Disposed_ = true;
                     // Remove the outer reference to this class so it can be
@@ -83,7 +83,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
         private EcrUserAccessForm.FormCommands commands = new EcrUserAccessForm.FormCommands();
         
         protected EcrUserAccessForm() : 
-                base(((DictionaryForm)(Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.DictionaryResources.Forms["ECR_User_Access"]))) {
+                base(((DictionaryForm)(root.Dictionary.Forms["ECR_User_Access"]))) {
         }
         #endregion
         
@@ -130,7 +130,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             private EcrUserAccessForm.EcrCompanyAccessScrollScrollingWindow _EcrCompanyAccessScroll;
             
             protected internal EcrUserAccessWindow() : 
-                    base(((Window)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"]))) {
+                    base(((Window)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"]))) {
             }
             
             [OriginalNameAttribute("ECR_Company_Access_Scroll")]
@@ -146,70 +146,70 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             [OriginalNameAttribute("(L) DDL_UserID")]
             public Microsoft.Dexterity.Bridge.SingleSelectList<System.Int16> LocalDdlUserId {
                 get {
-                    return ((SingleSelectList<System.Int16>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["(L) DDL_UserID"]));
+                    return ((SingleSelectList<System.Int16>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["(L) DDL_UserID"]));
                 }
             }
 
             [OriginalNameAttribute("User ID")]
             public FieldWithEvents<string> UserId {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["User ID"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["User ID"]));
                 }
             }
 
             [OriginalNameAttribute("User Name")]
             public FieldWithEvents<string> UserName {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["User Name"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["User Name"]));
                 }
             }
 
             [OriginalNameAttribute("Password")]
             public FieldWithEvents<string> Password {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["Password"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["Password"]));
                 }
             }
 
             [OriginalNameAttribute("Password Button")]
             public PushButton PasswordButton {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["Password Button"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["Password Button"]));
                 }
             }
 
             [OriginalNameAttribute("New Password")]
             public FieldWithEvents<string> NewPassword {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["New Password"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["New Password"]));
                 }
             }
 
             [OriginalNameAttribute("OK Button K")]
             public PushButton OkButtonK {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["OK Button K"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["OK Button K"]));
                 }
             }
 
             [OriginalNameAttribute("Delete Button")]
             public PushButton DeleteButton {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["Delete Button"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["Delete Button"]));
                 }
             }
 
             [OriginalNameAttribute("(L) PB_ReportValidation")]
             public PushButton LocalPbReportValidation {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["(L) PB_ReportValidation"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["(L) PB_ReportValidation"]));
                 }
             }
 
             [OriginalNameAttribute("WindowHelp")]
             public PushButton WindowHelp {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["WindowHelp"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].Fields["WindowHelp"]));
                 }
             }
         }
@@ -222,7 +222,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             private Microsoft.Dexterity.Bridge.ScrollingWindow scroll {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"];
                 }
             }
 
@@ -346,28 +346,28 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             [OriginalNameAttribute("Company Name")]
             public FieldWithEvents<string> CompanyName {
                 get {
-                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["Company Name"]));
+                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["Company Name"]));
                 }
             }
 
             [OriginalNameAttribute("Database Name")]
             public FieldWithEvents<string> DatabaseName {
                 get {
-                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["Database Name"]));
+                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["Database Name"]));
                 }
             }
 
             [OriginalNameAttribute("Allow Access")]
             public FieldWithEvents<bool> AllowAccess {
                 get {
-                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<System.Boolean>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["Allow Access"]));
+                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<System.Boolean>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["Allow Access"]));
                 }
             }
 
             [OriginalNameAttribute("User ID")]
             public FieldWithEvents<string> UserId {
                 get {
-                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["User ID"]));
+                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR_User_Access"].ScrollingWindows["ECR_Company_Access_Scroll"].Fields["User ID"]));
                 }
             }
         }
@@ -378,7 +378,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             private EcrUserAccessForm.EcrReportAccessScrollScrollingWindow _EcrReportAccessScroll;
             
             protected internal EcrReportAccessWindow() : 
-                    base(((Microsoft.Dexterity.Bridge.Window)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"]))) {
+                    base(((Microsoft.Dexterity.Bridge.Window)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"]))) {
             }
             
             [OriginalNameAttribute("ECR_Report_Access_Scroll")]
@@ -394,42 +394,42 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             [OriginalNameAttribute("User ID")]
             public FieldWithEvents<string> UserId {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["User ID"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["User ID"]));
                 }
             }
 
             [OriginalNameAttribute("(L) Group ID")]
             public FieldWithEvents<string> LocalGroupId {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["(L) Group ID"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["(L) Group ID"]));
                 }
             }
 
             [OriginalNameAttribute("(L) DDL_DatabaseID")]
             public Microsoft.Dexterity.Bridge.SingleSelectList<System.Int16> LocalDdlDatabaseId {
                 get {
-                    return ((SingleSelectList<System.Int16>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["(L) DDL_DatabaseID"]));
+                    return ((SingleSelectList<System.Int16>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["(L) DDL_DatabaseID"]));
                 }
             }
 
             [OriginalNameAttribute("OK Button K")]
             public PushButton OkButtonK {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["OK Button K"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["OK Button K"]));
                 }
             }
 
             [OriginalNameAttribute("Data Pathname")]
             public FieldWithEvents<string> DataPathname {
                 get {
-                    return ((FieldWithEvents<System.String>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["Data Pathname"]));
+                    return ((FieldWithEvents<System.String>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["Data Pathname"]));
                 }
             }
 
             [OriginalNameAttribute("Path Button[1]")]
             public PushButton PathButton1 {
                 get {
-                    return ((PushButton)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["Path Button[1]"]));
+                    return ((PushButton)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].Fields["Path Button[1]"]));
                 }
             }
         }
@@ -442,7 +442,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             private Microsoft.Dexterity.Bridge.ScrollingWindow scroll {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].ScrollingWindows["ECR_Report_Access_Scroll"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].ScrollingWindows["ECR_Report_Access_Scroll"];
                 }
             }
 
@@ -566,14 +566,14 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             [OriginalNameAttribute("ObjectName")]
             public FieldWithEvents<string> ObjectName {
                 get {
-                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].ScrollingWindows["ECR_Report_Access_Scroll"].Fields["ObjectName"]));
+                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<string>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].ScrollingWindows["ECR_Report_Access_Scroll"].Fields["ObjectName"]));
                 }
             }
 
             [OriginalNameAttribute("Allow Access")]
             public FieldWithEvents<bool> AllowAccess {
                 get {
-                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<System.Boolean>)(DictionaryResources.Forms["ECR_User_Access"].Windows["ECR Report Access"].ScrollingWindows["ECR_Report_Access_Scroll"].Fields["Allow Access"]));
+                    return ((Microsoft.Dexterity.Bridge.FieldWithEvents<System.Boolean>)(root.Dictionary.Forms["ECR_User_Access"].Windows["ECR Report Access"].ScrollingWindows["ECR_Report_Access_Scroll"].Fields["Allow Access"]));
                 }
             }
         }
@@ -591,7 +591,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Procedures["OPEN"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Procedures["OPEN"];
                 }
             }
             
@@ -680,7 +680,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_add_ecr_user"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_add_ecr_user"];
                 }
             }
             
@@ -805,7 +805,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_add_group"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_add_group"];
                 }
             }
             
@@ -946,7 +946,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_add_login"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_add_login"];
                 }
             }
             
@@ -1098,7 +1098,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_add_user"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_add_user"];
                 }
             }
             
@@ -1250,7 +1250,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_drop_ecr_user"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_drop_ecr_user"];
                 }
             }
             
@@ -1355,7 +1355,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_drop_group"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_drop_group"];
                 }
             }
             
@@ -1496,7 +1496,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_drop_login"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_drop_login"];
                 }
             }
             
@@ -1637,7 +1637,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_drop_user"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_drop_user"];
                 }
             }
             
@@ -1778,7 +1778,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_exist_object_permission"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_exist_object_permission"];
                 }
             }
             
@@ -1930,7 +1930,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_exists_ecr_user"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_exists_ecr_user"];
                 }
             }
             
@@ -2035,7 +2035,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_exists_group"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_exists_group"];
                 }
             }
             
@@ -2176,7 +2176,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_exists_login"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_exists_login"];
                 }
             }
             
@@ -2317,7 +2317,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_exists_user"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_exists_user"];
                 }
             }
             
@@ -2458,7 +2458,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_get_company_dbname"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_get_company_dbname"];
                 }
             }
             
@@ -2563,7 +2563,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_get_user_password"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_get_user_password"];
                 }
             }
             
@@ -2693,7 +2693,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_grant_object_permission"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_grant_object_permission"];
                 }
             }
             
@@ -2845,7 +2845,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_initialize_ecr"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_initialize_ecr"];
                 }
             }
             
@@ -2940,7 +2940,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_load_companies"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_load_companies"];
                 }
             }
             
@@ -3055,7 +3055,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_revoke_object_permissions"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_revoke_object_permissions"];
                 }
             }
             
@@ -3207,7 +3207,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_sql_depends"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_sql_depends"];
                 }
             }
             
@@ -3342,7 +3342,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Microsoft.Dexterity.Bridge.Script WrappedScript {
                 get {
-                    return DictionaryResources.Forms["ECR_User_Access"].Functions["fn_user_in_role"];
+                    return root.Dictionary.Forms["ECR_User_Access"].Functions["fn_user_in_role"];
                 }
             }
             

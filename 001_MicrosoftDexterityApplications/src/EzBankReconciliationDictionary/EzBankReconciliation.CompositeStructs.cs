@@ -463,7 +463,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		internal void synchronize_SmtpServerId(String value, Object synchKey) {
 			this._CompositeStruct.SmtpServerId = value;
 			if (this._ComponentCollection != null) {
-				this._ComponentCollection["SmtpServerId"] = value;
+				this._ComponentCollection["SMTP_ServerID"] = value;
 			}
 
 			this.synchronize(this._CompositeStruct);
@@ -472,7 +472,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		internal void synchronize_SmtpUserId(String value, Object synchKey) {
 			this._CompositeStruct.SmtpUserId = value;
 			if (this._ComponentCollection != null) {
-				this._ComponentCollection["SmtpUserId"] = value;
+				this._ComponentCollection["SMTP_UserID"] = value;
 			}
 
 			this.synchronize(this._CompositeStruct);
@@ -481,7 +481,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		internal void synchronize_SmtpPassword(String value, Object synchKey) {
 			this._CompositeStruct.SmtpPassword = value;
 			if (this._ComponentCollection != null) {
-				this._ComponentCollection["SmtpPassword"] = value;
+				this._ComponentCollection["SMTP_Password"] = value;
 			}
 
 			this.synchronize(this._CompositeStruct);
@@ -490,7 +490,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		internal void synchronize_SmtpEnableSsl(Boolean value, Object synchKey) {
 			this._CompositeStruct.SmtpEnableSsl = value;
 			if (this._ComponentCollection != null) {
-				this._ComponentCollection["SmtpEnableSsl"] = value;
+				this._ComponentCollection["SMTP_EnableSSL"] = value;
 			}
 
 			this.synchronize(this._CompositeStruct);
@@ -499,7 +499,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		internal void synchronize_SmtpPortId(String value, Object synchKey) {
 			this._CompositeStruct.SmtpPortId = value;
 			if (this._ComponentCollection != null) {
-				this._ComponentCollection["SmtpPortId"] = value;
+				this._ComponentCollection["SMTP_PortID"] = value;
 			}
 
 			this.synchronize(this._CompositeStruct);
@@ -508,7 +508,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		internal void synchronize_SmtpEMailAddress(String value, Object synchKey) {
 			this._CompositeStruct.SmtpEMailAddress = value;
 			if (this._ComponentCollection != null) {
-				this._ComponentCollection["SmtpEMailAddress"] = value;
+				this._ComponentCollection["SMTP_eMailAddress"] = value;
 			}
 
 			this.synchronize(this._CompositeStruct);

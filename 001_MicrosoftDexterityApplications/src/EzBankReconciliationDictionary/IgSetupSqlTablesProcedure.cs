@@ -35,7 +35,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		
 		protected override Dex.Script WrappedScript {
 			get {
-				return this.root.Dictionary.Procedures["IG_Setup_SQL_Tables"];
+				return root.Dictionary.Procedures["IG_Setup_SQL_Tables"];
 			}
 		}
 		

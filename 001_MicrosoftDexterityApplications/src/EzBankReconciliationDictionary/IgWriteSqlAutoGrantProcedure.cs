@@ -35,7 +35,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
 		
 		protected override Dex.Script WrappedScript {
 			get {
-				return this.root.Dictionary.Procedures["IG_Write_SQL_AutoGrant"];
+				return root.Dictionary.Procedures["IG_Write_SQL_AutoGrant"];
 			}
 		}
 		

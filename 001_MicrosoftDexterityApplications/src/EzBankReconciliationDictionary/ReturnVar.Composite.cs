@@ -5,8 +5,6 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
     using System.Diagnostics.CodeAnalysis;
     using System.Resources;
     using Microsoft.Dexterity.Bridge;
-    using RecordStatus = Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.EzBankReconciliationDictionaryApplication.RecordStatus;
-    using RecordType = Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.EzBankReconciliationDictionaryApplication.RecordType;
 
     /// <summary>
     /// Represents a passive record structure for use as a business rule function parameter.

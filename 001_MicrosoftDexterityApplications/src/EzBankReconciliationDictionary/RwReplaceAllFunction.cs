@@ -63,7 +63,7 @@ then it returns NString.
 		{
 			get
 			{
-				return Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.Global.Dictionary.Functions["rw_replace_all"];
+				return root.Dictionary.Functions["rw_replace_all"];
 			}
 		}
 		

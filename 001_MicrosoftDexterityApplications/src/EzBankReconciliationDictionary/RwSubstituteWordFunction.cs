@@ -60,7 +60,7 @@ Description:	The SINGLE occurance of NReplaceMe (ncReplaceMe) will be REPLACED w
 		{
 			get
 			{
-				return Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.Global.Dictionary.Functions["rw_substitute_word"];
+				return root.Dictionary.Functions["rw_substitute_word"];
 			}
 		}
 		

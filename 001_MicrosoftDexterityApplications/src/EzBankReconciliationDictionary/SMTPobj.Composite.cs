@@ -4,8 +4,6 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
     using System.Diagnostics.CodeAnalysis;
     using System.Resources;
     using Microsoft.Dexterity.Bridge;
-    using RecordStatus = Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.EzBankReconciliationDictionaryApplication.RecordStatus;
-    using RecordType = Microsoft.Dexterity.Applications.EzBankReconciliationDictionary.EzBankReconciliationDictionaryApplication.RecordType;
 
     /// <summary>
     /// Represents both a record and a composite field.

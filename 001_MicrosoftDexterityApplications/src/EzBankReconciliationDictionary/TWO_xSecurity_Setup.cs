@@ -4,10 +4,7 @@ using System.Runtime.InteropServices;
 using System;
 using System.Collections.Generic;
 using System.Diagnostics.CodeAnalysis;
-using globalVars=Microsoft.Dexterity.Applications.GlobalVars;
-using staticVars = Microsoft.Dexterity.Applications.DynamicsDictionary.StaticVariables;
 using local=Microsoft.Dexterity.Applications.EzBankReconciliationDictionary;
-using staticFuncs = Microsoft.Dexterity.Applications.DynamicsDictionary.StaticFunctions;
 using Microsoft.Dexterity.Applications;
 using Microsoft.Dexterity.Applications.EzBankReconciliationDictionary; 
 using Microsoft.Dexterity.Applications.DynamicsDictionary;
@@ -35,7 +32,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 	{
 		if (managedResources && (!Disposed_))
 		{
-			Dex.Dictionary.Forms.Remove(Dex.Dictionary.Forms["TWO_xSecurity_Setup"]);
+			root.Dictionary.Forms.Remove(root.Dictionary.Forms["TWO_xSecurity_Setup"]);
 			Disposed_ = true;
 			instance = null;
 		}
@@ -49,7 +46,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 	private FormFunctions functions = new FormFunctions();
 	private FormTables tables = new FormTables();
 	private FormCommands commands = new FormCommands();
-	protected TwoXSecuritySetupForm() : base(Dex.Dictionary.Forms["TWO_xSecurity_Setup"])
+	protected TwoXSecuritySetupForm() : base(root.Dictionary.Forms["TWO_xSecurity_Setup"])
 	{
 	}
 	#region Properties
@@ -62,14 +59,14 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 	[Dex.OriginalNameAttribute("TWO_xSecurity_Setup")]
 	public class TwoXSecuritySetupWindow : Dex.WindowProxy
 	{
-	protected internal TwoXSecuritySetupWindow() : base(Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Windows["TWO_xSecurity_Setup"])
+	protected internal TwoXSecuritySetupWindow() : base(root.Dictionary.Forms["TWO_xSecurity_Setup"].Windows["TWO_xSecurity_Setup"])
 	{
 	}
 	#region Fields
 	[Dex.OriginalNameAttribute("(L) Display_Names")]
-	public Dex.SingleSelectList<short> LocalDisplayNames { get { return (Dex.SingleSelectList<short>)Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Windows["TWO_xSecurity_Setup"].Fields["(L) Display_Names"]; } }
+	public Dex.SingleSelectList<short> LocalDisplayNames { get { return (Dex.SingleSelectList<short>)root.Dictionary.Forms["TWO_xSecurity_Setup"].Windows["TWO_xSecurity_Setup"].Fields["(L) Display_Names"]; } }
 	[Dex.OriginalNameAttribute("(L) Tech_Names")]
-	public Dex.SingleSelectList<short> LocalTechNames { get { return (Dex.SingleSelectList<short>)Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Windows["TWO_xSecurity_Setup"].Fields["(L) Tech_Names"]; } }
+	public Dex.SingleSelectList<short> LocalTechNames { get { return (Dex.SingleSelectList<short>)root.Dictionary.Forms["TWO_xSecurity_Setup"].Windows["TWO_xSecurity_Setup"].Fields["(L) Tech_Names"]; } }
 	#endregion
 	}
 	#endregion
@@ -95,15 +92,15 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		private Dictionary<string, string> userProperties;
 		private string documentation;
 		#region Events
-		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Precede); } remove { RemoveEventHandler(value); } }
-		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.Follow); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Before); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.After); } remove { RemoveEventHandler(value); } }
 		#endregion
 		#region Constructor
 		private FnAltReportSecurityFunction(): base()
 		{
 		}
 		#endregion
-		protected override Dex.Script WrappedScript { get { return Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_alt_report_security"]; } }
+		protected override Dex.Script WrappedScript { get { return root.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_alt_report_security"]; } }
 		#region Properties
 		[CLSCompliant(false)]
 		public static FnAltReportSecurityFunction _Instance { get { if(instance == null) instance = new FnAltReportSecurityFunction(); return instance; } }
@@ -171,15 +168,15 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		private Dictionary<string, string> userProperties;
 		private string documentation;
 		#region Events
-		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Precede); } remove { RemoveEventHandler(value); } }
-		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.Follow); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Before); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.After); } remove { RemoveEventHandler(value); } }
 		#endregion
 		#region Constructor
 		private FnAltWindowSecurityFunction(): base()
 		{
 		}
 		#endregion
-		protected override Dex.Script WrappedScript { get { return Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_alt_window_security"]; } }
+		protected override Dex.Script WrappedScript { get { return root.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_alt_window_security"]; } }
 		#region Properties
 		[CLSCompliant(false)]
 		public static FnAltWindowSecurityFunction _Instance { get { if(instance == null) instance = new FnAltWindowSecurityFunction(); return instance; } }
@@ -246,15 +243,15 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		private Dictionary<string, string> userProperties;
 		private string documentation;
 		#region Events
-		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Precede); } remove { RemoveEventHandler(value); } }
-		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.Follow); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Before); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.After); } remove { RemoveEventHandler(value); } }
 		#endregion
 		#region Constructor
 		private FnCheckSecurityFunction(): base()
 		{
 		}
 		#endregion
-		protected override Dex.Script WrappedScript { get { return Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_check_security"]; } }
+		protected override Dex.Script WrappedScript { get { return root.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_check_security"]; } }
 		#region Properties
 		[CLSCompliant(false)]
 		public static FnCheckSecurityFunction _Instance { get { if(instance == null) instance = new FnCheckSecurityFunction(); return instance; } }
@@ -314,15 +311,15 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		private Dictionary<string, string> userProperties;
 		private string documentation;
 		#region Events
-		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Precede); } remove { RemoveEventHandler(value); } }
-		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.Follow); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Before); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.After); } remove { RemoveEventHandler(value); } }
 		#endregion
 		#region Constructor
 		private FnCheckSecurity10Function(): base()
 		{
 		}
 		#endregion
-		protected override Dex.Script WrappedScript { get { return Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_check_security_10"]; } }
+		protected override Dex.Script WrappedScript { get { return root.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_check_security_10"]; } }
 		#region Properties
 		[CLSCompliant(false)]
 		public static FnCheckSecurity10Function _Instance { get { if(instance == null) instance = new FnCheckSecurity10Function(); return instance; } }
@@ -405,15 +402,15 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		private Dictionary<string, string> userProperties;
 		private string documentation;
 		#region Events
-		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Precede); } remove { RemoveEventHandler(value); } }
-		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.Follow); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeBeforeOriginal { add { AddEventHandler(value, Dex.AttachType.Before); } remove { RemoveEventHandler(value); } }
+		public event InvokeEventHandler InvokeAfterOriginal { add { AddEventHandler(value, Dex.AttachType.After); } remove { RemoveEventHandler(value); } }
 		#endregion
 		#region Constructor
 		private FnSetupSecurityTaskFunction(): base()
 		{
 		}
 		#endregion
-		protected override Dex.Script WrappedScript { get { return Dex.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_setup_security_task"]; } }
+		protected override Dex.Script WrappedScript { get { return root.Dictionary.Forms["TWO_xSecurity_Setup"].Functions["fn_setup_security_task"]; } }
 		#region Properties
 		[CLSCompliant(false)]
 		public static FnSetupSecurityTaskFunction _Instance { get { if(instance == null) instance = new FnSetupSecurityTaskFunction(); return instance; } }

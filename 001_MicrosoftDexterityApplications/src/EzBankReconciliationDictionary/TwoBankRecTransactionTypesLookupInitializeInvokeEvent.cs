@@ -52,7 +52,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		{
 			add
 			{
-                this.AddEventHandler(value, AttachType.Pre);
+                this.AddEventHandler(value, AttachType.Before);
 			}
 			remove
 			{
@@ -67,7 +67,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 		{
 			add
 			{
-                this.AddEventHandler(value, AttachType.Post);
+                this.AddEventHandler(value, AttachType.After);
 			}
 			remove
 			{

@@ -16,7 +16,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
         private FormCommands commands = new FormCommands();
         
         protected TwoCrystalDocumentsMstrForm() : 
-                base(Dictionary.Forms["TWO_Crystal_Documents_MSTR"]) {
+                base(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"]) {
         }
         
         private static TwoCrystalDocumentsMstrForm instance;
@@ -62,7 +62,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 return;
             }
             if ((this.Disposed_ == false)) {
-                Dictionary.Forms.Remove(Dictionary.Forms["TWO_Crystal_Documents_MSTR"]);
+                root.Dictionary.Forms.Remove(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"]);
                 this.Disposed_ = true;
                 instance = null;
             }
@@ -96,293 +96,293 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
         public class TwoCrystalDocumentsMstrWindow : WindowProxy {
             
             protected internal TwoCrystalDocumentsMstrWindow() : 
-                    base(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"]) {
+                    base(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"]) {
             }
             
             [OriginalNameAttribute("Crystal Report Type")]
             public SingleSelectList<short> CrystalReportType {
                 get {
-                    return ((SingleSelectList<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Crystal Report Type"]));
+                    return ((SingleSelectList<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Crystal Report Type"]));
                 }
             }
             
             [OriginalNameAttribute("Email Card ID")]
             public FieldWithEvents<string> EmailCardId {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Card ID"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Card ID"]));
                 }
             }
             
             [OriginalNameAttribute("Lookup Buttons[1]")]
             public PushButton LookupButtons1 {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Lookup Buttons[1]"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Lookup Buttons[1]"]));
                 }
             }
             
             [OriginalNameAttribute("Report Name")]
             public FieldWithEvents<string> ReportName {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Report Name"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Report Name"]));
                 }
             }
             
             [OriginalNameAttribute("Lookup Button 1")]
             public PushButton LookupButton1 {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Lookup Button 1"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Lookup Button 1"]));
                 }
             }
             
             [OriginalNameAttribute("Default Report")]
             public FieldWithEvents<bool> DefaultReport {
                 get {
-                    return ((FieldWithEvents<bool>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Default Report"]));
+                    return ((FieldWithEvents<bool>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Default Report"]));
                 }
             }
             
             [OriginalNameAttribute("Description")]
             public FieldWithEvents<string> Description {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Description"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Description"]));
                 }
             }
             
             [OriginalNameAttribute("Email Document Format")]
             public SingleSelectList<short> EmailDocumentFormat {
                 get {
-                    return ((SingleSelectList<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Document Format"]));
+                    return ((SingleSelectList<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Document Format"]));
                 }
             }
             
             [OriginalNameAttribute("Crystal Source File")]
             public FieldWithEvents<string> CrystalSourceFile {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Crystal Source File"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Crystal Source File"]));
                 }
             }
             
             [OriginalNameAttribute("Path Button[1]")]
             public PushButton PathButton1 {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Path Button[1]"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Path Button[1]"]));
                 }
             }
             
             [OriginalNameAttribute("Crystal Destination File")]
             public FieldWithEvents<string> CrystalDestinationFile {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Crystal Destination File"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Crystal Destination File"]));
                 }
             }
             
             [OriginalNameAttribute("Path Button[2]")]
             public PushButton PathButton2 {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Path Button[2]"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Path Button[2]"]));
                 }
             }
             
             [OriginalNameAttribute("Email Message ID")]
             public FieldWithEvents<string> EmailMessageId {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Message ID"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Message ID"]));
                 }
             }
             
             [OriginalNameAttribute("Lookup Buttons[2]")]
             public PushButton LookupButtons2 {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Lookup Buttons[2]"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Lookup Buttons[2]"]));
                 }
             }
             
             [OriginalNameAttribute("Email Document")]
             public FieldWithEvents<bool> EmailDocument {
                 get {
-                    return ((FieldWithEvents<bool>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Document"]));
+                    return ((FieldWithEvents<bool>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Document"]));
                 }
             }
             
             [OriginalNameAttribute("Auto Send Email")]
             public FieldWithEvents<bool> AutoSendEmail {
                 get {
-                    return ((FieldWithEvents<bool>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Auto Send Email"]));
+                    return ((FieldWithEvents<bool>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Auto Send Email"]));
                 }
             }
             
             [OriginalNameAttribute("Sort By")]
             public SingleSelectList<short> SortBy {
                 get {
-                    return ((SingleSelectList<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Sort By"]));
+                    return ((SingleSelectList<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Sort By"]));
                 }
             }
             
             [OriginalNameAttribute("Save Button")]
             public PushButton SaveButton {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Save Button"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Save Button"]));
                 }
             }
             
             [OriginalNameAttribute("Clear Button")]
             public PushButton ClearButton {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Clear Button"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Clear Button"]));
                 }
             }
             
             [OriginalNameAttribute("Delete Button")]
             public PushButton DeleteButton {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Delete Button"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Delete Button"]));
                 }
             }
             
             [OriginalNameAttribute("WindowPrint")]
             public PushButton WindowPrint {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["WindowPrint"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["WindowPrint"]));
                 }
             }
             
             [OriginalNameAttribute("Note Present Button - Toolbar")]
             public PushButton NotePresentButtonToolbar {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Present Button - Toolbar"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Present Button - Toolbar"]));
                 }
             }
             
             [OriginalNameAttribute("WindowHelp")]
             public PushButton WindowHelp {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["WindowHelp"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["WindowHelp"]));
                 }
             }
             
             [OriginalNameAttribute("Top of File Button - Toolbar")]
             public PushButton TopOfFileButtonToolbar {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Top of File Button - Toolbar"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Top of File Button - Toolbar"]));
                 }
             }
             
             [OriginalNameAttribute("Previous Button - Toolbar")]
             public PushButton PreviousButtonToolbar {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Previous Button - Toolbar"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Previous Button - Toolbar"]));
                 }
             }
             
             [OriginalNameAttribute("Next Button - Toolbar")]
             public PushButton NextButtonToolbar {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Next Button - Toolbar"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Next Button - Toolbar"]));
                 }
             }
             
             [OriginalNameAttribute("End of File Button - Toolbar")]
             public PushButton EndOfFileButtonToolbar {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["End of File Button - Toolbar"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["End of File Button - Toolbar"]));
                 }
             }
             
             [OriginalNameAttribute("Note Name")]
             public FieldWithEvents<string> NoteName {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Name"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Name"]));
                 }
             }
             
             [OriginalNameAttribute("Dummy Note Show Hide")]
             public FieldWithEvents<short> DummyNoteShowHide {
                 get {
-                    return ((FieldWithEvents<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Dummy Note Show Hide"]));
+                    return ((FieldWithEvents<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Dummy Note Show Hide"]));
                 }
             }
             
             [OriginalNameAttribute("Note Absent Button - Toolbar ")]
             public PushButton NoteAbsentButtonToolbar {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Absent Button - Toolbar "]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Absent Button - Toolbar "]));
                 }
             }
             
             [OriginalNameAttribute("Dummy Record Note Show Hide")]
             public FieldWithEvents<short> DummyRecordNoteShowHide {
                 get {
-                    return ((FieldWithEvents<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Dummy Record Note Show Hide"]));
+                    return ((FieldWithEvents<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Dummy Record Note Show Hide"]));
                 }
             }
             
             [OriginalNameAttribute("Display Existing Record")]
             public FieldWithEvents<bool> DisplayExistingRecord {
                 get {
-                    return ((FieldWithEvents<bool>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Display Existing Record"]));
+                    return ((FieldWithEvents<bool>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Display Existing Record"]));
                 }
             }
             
             [OriginalNameAttribute("Note Index")]
             public FieldWithEvents<decimal> NoteIndex {
                 get {
-                    return ((FieldWithEvents<decimal>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Index"]));
+                    return ((FieldWithEvents<decimal>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Note Index"]));
                 }
             }
             
             [OriginalNameAttribute("(L) Temp Control Number")]
             public FieldWithEvents<string> LocalTempControlNumber {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Temp Control Number"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Temp Control Number"]));
                 }
             }
             
             [OriginalNameAttribute("(L) Format_Indicator")]
             public FieldWithEvents<short> LocalFormatIndicator {
                 get {
-                    return ((FieldWithEvents<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Format_Indicator"]));
+                    return ((FieldWithEvents<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Format_Indicator"]));
                 }
             }
             
             [OriginalNameAttribute("Email Dictionary ID")]
             public FieldWithEvents<short> EmailDictionaryId {
                 get {
-                    return ((FieldWithEvents<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Dictionary ID"]));
+                    return ((FieldWithEvents<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Email Dictionary ID"]));
                 }
             }
             
             [OriginalNameAttribute("(L) Temp Control Email Card ID")]
             public FieldWithEvents<string> LocalTempControlEmailCardId {
                 get {
-                    return ((FieldWithEvents<string>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Temp Control Email Card ID"]));
+                    return ((FieldWithEvents<string>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Temp Control Email Card ID"]));
                 }
             }
             
             [OriginalNameAttribute("(L) Temp Control Report Type")]
             public FieldWithEvents<short> LocalTempControlReportType {
                 get {
-                    return ((FieldWithEvents<short>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Temp Control Report Type"]));
+                    return ((FieldWithEvents<short>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) Temp Control Report Type"]));
                 }
             }
             
             [OriginalNameAttribute("(L) bool_FillReportProperties")]
             public FieldWithEvents<bool> LocalBoolFillReportProperties {
                 get {
-                    return ((FieldWithEvents<bool>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) bool_FillReportProperties"]));
+                    return ((FieldWithEvents<bool>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["(L) bool_FillReportProperties"]));
                 }
             }
             
             [OriginalNameAttribute("Zoom Buttons[1]")]
             public PushButton ZoomButtons1 {
                 get {
-                    return ((PushButton)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Zoom Buttons[1]"]));
+                    return ((PushButton)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Zoom Buttons[1]"]));
                 }
             }
             
             [OriginalNameAttribute("Auto Export")]
             public FieldWithEvents<bool> AutoExport {
                 get {
-                    return ((FieldWithEvents<bool>)(Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Auto Export"]));
+                    return ((FieldWithEvents<bool>)(root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Windows["TWO_Crystal_Documents_MSTR"].Fields["Auto Export"]));
                 }
             }
         }
@@ -424,7 +424,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["Display_Existing_Record"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["Display_Existing_Record"];
                 }
             }
             
@@ -586,7 +586,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["Handle_Changes"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["Handle_Changes"];
                 }
             }
             
@@ -704,7 +704,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["OPEN"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["OPEN"];
                 }
             }
             
@@ -828,7 +828,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["Save_Record"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Procedures["Save_Record"];
                 }
             }
             
@@ -980,7 +980,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_DestBoolToInt"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_DestBoolToInt"];
                 }
             }
             
@@ -1093,7 +1093,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_DocOuputType_ToStr"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_DocOuputType_ToStr"];
                 }
             }
             
@@ -1206,7 +1206,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_DocOutputType_ToInt"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_DocOutputType_ToInt"];
                 }
             }
             
@@ -1319,7 +1319,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_exists"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_exists"];
                 }
             }
             
@@ -1452,7 +1452,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_getListOfDefaultReports"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_getListOfDefaultReports"];
                 }
             }
             
@@ -1579,7 +1579,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_getListOfGenericReports"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_getListOfGenericReports"];
                 }
             }
             
@@ -1731,7 +1731,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_getRptSource"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_getRptSource"];
                 }
             }
             
@@ -1864,7 +1864,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_get_default_report"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_get_default_report"];
                 }
             }
             
@@ -2024,7 +2024,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_init"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_init"];
                 }
             }
             
@@ -2127,7 +2127,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             
             protected override Script WrappedScript {
                 get {
-                    return Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_unmark_default_report"];
+                    return root.Dictionary.Forms["TWO_Crystal_Documents_MSTR"].Functions["fn_unmark_default_report"];
                 }
             }
             

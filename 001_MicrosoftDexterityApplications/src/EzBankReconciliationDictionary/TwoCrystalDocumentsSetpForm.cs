@@ -272,7 +272,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -284,7 +284,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -363,7 +363,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[0] = Table.ToArgument(TwoCrystalDocumentsSetp);
 
                 args[1] = base.PrimitiveToArgument(OutExisting);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!OutExisting.IsAnchored) {
                     OutExisting.Value = (bool)args[1].Value;
                 }
@@ -433,7 +433,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -445,7 +445,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -524,7 +524,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[0] = Table.ToArgument(TwoCrystalDocumentsSetp);
 
                 args[1] = base.PrimitiveToArgument(OutHandled);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!OutHandled.IsAnchored) {
                     OutHandled.Value = (bool)args[1].Value;
                 }
@@ -594,7 +594,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -606,7 +606,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -685,7 +685,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[0] = Table.ToArgument(TwoCrystalDocumentsSetp);
 
                 args[1] = base.PrimitiveToArgument(OutSaved);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!OutSaved.IsAnchored) {
                     OutSaved.Value = (bool)args[1].Value;
                 }
@@ -787,7 +787,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -799,7 +799,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -879,7 +879,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[0] = base.PrimitiveToArgument(fieldReturnValue);
 
                 args[1] = base.PrimitiveToArgument(OUseSmtp);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!OUseSmtp.IsAnchored) {
                     OUseSmtp.Value = (bool)args[1].Value;
                 }
@@ -958,7 +958,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -970,7 +970,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -1050,7 +1050,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[0] = base.PrimitiveToArgument(fieldReturnValue);
 
                 args[1] = base.PrimitiveToArgument(NoMethodToUse);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!NoMethodToUse.IsAnchored) {
                     NoMethodToUse.Value = (short)args[1].Value;
                 }
@@ -1129,7 +1129,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -1141,7 +1141,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -1227,7 +1227,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[2] = base.PrimitiveToArgument(NEmailRecipient);
 
                 args[3] = base.PrimitiveToArgument(NEmailType);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!NEmailRecipient.IsAnchored) {
                     NEmailRecipient.Value = (string)args[2].Value;
                 }
@@ -1332,7 +1332,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeBeforeOriginal {
                 add {
-                    AddEventHandler(value, AttachType.BEFORE_ORIGINAL);
+                    AddEventHandler(value, AttachType.Before);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -1344,7 +1344,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
             /// </summary>
             public event InvokeEventHandler InvokeAfterOriginal {
                 add {
-                    AddEventHandler(value, AttachType.AFTER_ORIGINAL);
+                    AddEventHandler(value, AttachType.After);
                 }
                 remove {
                     RemoveEventHandler(value);
@@ -1424,7 +1424,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary {
                 args[0] = base.PrimitiveToArgument(fieldReturnValue);
 
                 args[1] = base.PrimitiveToArgument(NoSmtp);
-                WrappedScript.Invoke(args, InvokeOptions.Standard);
+                WrappedScript.Invoke(args, InvokeOptions.None);
                 if (!NoSmtp.IsAnchored) {
                     NoSmtp.Value = (EvtaNex.SMTP.Smtp)args[1].Value;
                 }

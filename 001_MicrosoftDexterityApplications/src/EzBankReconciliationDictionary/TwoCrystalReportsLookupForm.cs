@@ -119,7 +119,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
                 args[0] = this.PrimitiveToArgument(NTaskCode);
                 args[1] = this.PrimitiveToArgument(NDescription);
                 args[2] = this.PrimitiveToArgument(NSortBy);
-                this.WrappedScript.Invoke(args, global::Microsoft.Dexterity.Bridge.InvokeOptions.Original);
+                this.WrappedScript.Invoke(args, global::Microsoft.Dexterity.Bridge.InvokeOptions.None);
             }
             
             /// <summary>

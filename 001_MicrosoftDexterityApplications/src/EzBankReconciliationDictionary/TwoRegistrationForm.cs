@@ -320,7 +320,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
             {
                 add
                 {
-                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.Pre);
+                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.Before);
                 }
                 remove
                 {
@@ -332,7 +332,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
             {
                 add
                 {
-                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.Post);
+                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.After);
                 }
                 remove
                 {
@@ -435,7 +435,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
             {
                 add
                 {
-                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.Pre);
+                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.Before);
                 }
                 remove
                 {
@@ -447,7 +447,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
             {
                 add
                 {
-                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.Post);
+                    AddEventHandler(value, Microsoft.Dexterity.Bridge.AttachType.After);
                 }
                 remove
                 {

@@ -4,10 +4,7 @@ using System.Collections.Generic;
 using System.Diagnostics.CodeAnalysis;
 using System.Runtime.CompilerServices;
 using Microsoft.Dexterity.Bridge;
-using root = Microsoft.Dexterity.Bridge.SourceCode;
 using Microsoft.Dexterity.Applications;
-using Microsoft.Dexterity.Applications.Dynamics;
-using Microsoft.Dexterity.Shell;
 
 namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 {

@@ -241,7 +241,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistrationFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -250,7 +250,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistrationFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -360,7 +360,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistration2010Function.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -369,7 +369,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistration2010Function.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -479,7 +479,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistration4Function.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -488,7 +488,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistration4Function.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -598,7 +598,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistration5Function.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -607,7 +607,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistration5Function.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -717,7 +717,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistrationMultiProdFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -726,7 +726,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnChkRegistrationMultiProdFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -844,7 +844,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnCreateInstallTableFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -853,7 +853,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnCreateInstallTableFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -955,7 +955,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnExistsInstallRecordFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -964,7 +964,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnExistsInstallRecordFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1074,7 +1074,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnExistsInstallTableFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1083,7 +1083,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnExistsInstallTableFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1185,7 +1185,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnGetInstallDateFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1194,7 +1194,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnGetInstallDateFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1304,7 +1304,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnRequiredFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1313,7 +1313,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnRequiredFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1431,7 +1431,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnWriteInstallRecordFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1440,7 +1440,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnWriteInstallRecordFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1566,7 +1566,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnZoomFormFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1575,7 +1575,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event FnZoomFormFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1717,7 +1717,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event RwReplaceAllFunction.InvokeEventHandler InvokeBeforeOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.BeforeOriginal);
+					this.AddEventHandler(value, AttachType.Before);
 				}
 				remove {
 					this.RemoveEventHandler(value);
@@ -1726,7 +1726,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary{
 			
 			public event RwReplaceAllFunction.InvokeEventHandler InvokeAfterOriginal {
 				add {
-					this.AddEventHandler(value, AttachType.AfterOriginal);
+					this.AddEventHandler(value, AttachType.After);
 				}
 				remove {
 					this.RemoveEventHandler(value);

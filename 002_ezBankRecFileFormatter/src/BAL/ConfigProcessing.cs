@@ -2,10 +2,10 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using ezBankRecFileFormatter.Shared;
-using TheWorldOnLine.ConfigProcessing;
-using DRAVONIX = TheWorldOnLine.Exceptions;
-using TheWorldOnLine.Xml;
-using TheWorldOnLine.Shared;
+using EvtaNex.ConfigProcessing;
+using DRAVONIX = DRAVONIX.Exceptions;
+using EvtaNex.Xml;
+using EvtaNex.Shared;
 using System.Reflection;
 
 namespace ezBankRecFileFormatter.BAL
@@ -106,7 +106,7 @@ namespace ezBankRecFileFormatter.BAL
 
                                         break;
                                 default:
-                                            throw new DRAVONIX.OutOfRangeException(determinationModelValue + "-" + MethodBase.GetCurrentMethod().Name.Trim());                                       
+                                            throw new DRAVONIX::OutOfRangeException(determinationModelValue + "-" + MethodBase.GetCurrentMethod().Name.Trim());                                       
 
  
                                     }
