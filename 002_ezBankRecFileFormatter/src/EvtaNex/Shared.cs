@@ -1,5 +1,6 @@
 // Written for this repository: the author's shared library (EvtaNex) is not part of it. These are the members of
-// EvtaNex.Shared that 002 calls (callers: BAL/ConfigProcessing.cs, ProcessFiles.cs).
+// EvtaNex.Shared that 002 calls (callers: BAL/ConfigProcessing.cs, ProcessFiles.cs). Common.ToNumeric is the one of
+// EvtaNex/Shared/Common.vb.
 using System;
 using System.Globalization;
 
@@ -49,19 +50,6 @@ namespace EvtaNex.Shared
 			if (String.IsNullOrWhiteSpace(format))
 				return DateTime.Parse(value.Trim(), CultureInfo.InvariantCulture);
 			return DateTime.ParseExact(value.Trim(), format, CultureInfo.InvariantCulture);
-		}
-	}
-
-	public static class Common
-	{
-		/// <summary>
-		/// The amount written in the value; zero when blank
-		/// </summary>
-		public static decimal ToNumeric(string value)
-		{
-			if (String.IsNullOrWhiteSpace(value))
-				return 0;
-			return Decimal.Parse(value.Trim(), NumberStyles.Number | NumberStyles.AllowParentheses, CultureInfo.InvariantCulture);
 		}
 	}
 }
