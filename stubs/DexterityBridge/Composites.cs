@@ -5,7 +5,8 @@ using System.Collections.Generic;
 
 namespace Microsoft.Dexterity.Bridge
 {
-    /// <summary>The value of an anchored composite field: its components by name.</summary>
+    /// <summary>The value of an anchored composite field: its components by name. Setting a component changes the
+    /// composite field.</summary>
     public class Composite
     {
         private readonly Dictionary<string, FieldCell> components = new Dictionary<string, FieldCell>(StringComparer.Ordinal);

@@ -8,9 +8,12 @@ using System.Reflection;
 
 namespace Microsoft.Dexterity.Bridge
 {
-    /// <summary>The dictionary of one product, as the runtime loaded it.</summary>
+    /// <summary>The dictionary of one product, as the runtime loaded it. The runtime loads a product's dictionary once:
+    /// every DictionaryRoot of one product id reaches the same forms, tables and scripts.</summary>
     public class DictionaryRoot
     {
+        private static readonly Dictionary<short, DictionaryRoot> loaded = new Dictionary<short, DictionaryRoot>();
+
         private readonly BaseNamedCollection<DictionaryForm> forms;
         private readonly BaseNamedCollection<Table> tables;
         private readonly BaseNamedCollection<Script> procedures;
@@ -19,10 +22,23 @@ namespace Microsoft.Dexterity.Bridge
         public DictionaryRoot(short productId, bool isMainDictionary)
         {
             ProductId = productId;
-            forms = new BaseNamedCollection<DictionaryForm>(name => new DictionaryForm(this, name));
-            tables = new BaseNamedCollection<Table>(name => new Table(this, name, null));
-            procedures = new BaseNamedCollection<Script>(name => new Script(name, "global procedure", false));
-            functions = new BaseNamedCollection<Script>(name => new Script(name, "global function", true));
+            lock (loaded)
+            {
+                DictionaryRoot first;
+                if (loaded.TryGetValue(productId, out first))
+                {
+                    forms = first.forms;
+                    tables = first.tables;
+                    procedures = first.procedures;
+                    functions = first.functions;
+                    return;
+                }
+                forms = new BaseNamedCollection<DictionaryForm>(name => new DictionaryForm(this, name));
+                tables = new BaseNamedCollection<Table>(name => new Table(this, name, null));
+                procedures = new BaseNamedCollection<Script>(name => new Script(name, "global procedure", false));
+                functions = new BaseNamedCollection<Script>(name => new Script(name, "global function", true));
+                loaded.Add(productId, this);
+            }
         }
 
         public short ProductId { get; private set; }

@@ -67,14 +67,17 @@ namespace Microsoft.Dexterity.Applications.DynamicsDictionary
     public class McDefStructureComposite
     {
         private McDefStructureCompositeData data;
+        private readonly ComponentValueCollection components;
 
         public McDefStructureComposite(McDefStructureCompositeData data)
         {
             this.data = data;
         }
 
+        /// <summary>A composite over the component values a script passed; setting <see cref="Value"/> writes them back.</summary>
         public McDefStructureComposite(ComponentValueCollection components)
         {
+            this.components = components;
             if (components != null)
                 FromResult(components);
         }
@@ -99,6 +102,13 @@ namespace Microsoft.Dexterity.Applications.DynamicsDictionary
         public McDefStructureCompositeData Value
         {
             get { return data; }
+            set
+            {
+                data = value;
+                if (components != null)
+                    foreach (KeyValuePair<string, object> component in value.Components)
+                        components[component.Key] = component.Value;
+            }
         }
 
         public virtual Argument ToArgument()

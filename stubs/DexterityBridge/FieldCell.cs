@@ -63,7 +63,7 @@ namespace Microsoft.Dexterity.Bridge
                     return (T)(object)string.Empty;
                 if (IsAnchored && typeof(T) == typeof(Composite))
                 {
-                    value = new Composite(FullName, Dictionary, changed);
+                    value = new Composite(FullName, Dictionary, ComponentChanged);
                     return (T)value;
                 }
                 return default(T);
@@ -71,6 +71,15 @@ namespace Microsoft.Dexterity.Bridge
             if (value is T)
                 return (T)value;
             return (T)Convert.ChangeType(value, typeof(T));
+        }
+
+        /// <summary>A component of this composite cell changed: the composite changed.</summary>
+        private void ComponentChanged()
+        {
+            if (changed != null)
+                changed();
+            if (Change != null)
+                Change(new CompositeField(this), EventArgs.Empty);
         }
 
         internal void Set(object newValue, object sender)
