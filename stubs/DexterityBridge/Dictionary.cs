@@ -35,8 +35,8 @@ namespace Microsoft.Dexterity.Bridge
                 }
                 forms = new BaseNamedCollection<DictionaryForm>(name => new DictionaryForm(this, name));
                 tables = new BaseNamedCollection<Table>(name => new Table(this, name, null));
-                procedures = new BaseNamedCollection<Script>(name => new Script(name, "global procedure", false));
-                functions = new BaseNamedCollection<Script>(name => new Script(name, "global function", true));
+                procedures = new BaseNamedCollection<Script>(name => new Script(false));
+                functions = new BaseNamedCollection<Script>(name => new Script(true));
                 loaded.Add(productId, this);
             }
         }
@@ -153,16 +153,13 @@ namespace Microsoft.Dexterity.Bridge
 
         internal DictionaryForm(DictionaryRoot dictionary, string name)
         {
-            Name = name;
             string owner = "form '" + name + "'";
             windows = new BaseNamedCollection<Window>(w => new Window(dictionary, "window '" + w + "' of " + owner));
             tables = new BaseNamedCollection<Table>(t => new Table(dictionary, t, owner));
-            procedures = new BaseNamedCollection<Script>(p => new Script(p, "procedure of " + owner, false));
-            functions = new BaseNamedCollection<Script>(f => new Script(f, "function of " + owner, true));
+            procedures = new BaseNamedCollection<Script>(p => new Script(false));
+            functions = new BaseNamedCollection<Script>(f => new Script(true));
             commands = new BaseNamedCollection<Command>(c => new Command(c, owner));
         }
-
-        public string Name { get; private set; }
 
         public BaseNamedCollection<Window> Windows { get { return windows; } }
 
@@ -249,11 +246,8 @@ namespace Microsoft.Dexterity.Bridge
     {
         internal Command(string name, string owner)
         {
-            Name = name;
             FullName = "command '" + name + "' of " + owner;
         }
-
-        public string Name { get; private set; }
 
         public string FullName { get; private set; }
     }
@@ -278,8 +272,6 @@ namespace Microsoft.Dexterity.Bridge
             this.owner = owner;
             this.fields = fields;
         }
-
-        public string Name { get { return name; } }
 
         public FieldCollection Fields { get { return fields; } }
 

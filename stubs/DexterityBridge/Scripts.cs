@@ -12,16 +12,10 @@ namespace Microsoft.Dexterity.Bridge
     {
         private readonly List<Attachment> handlers = new List<Attachment>();
 
-        internal Script(string name, string owner, bool isFunction)
+        internal Script(bool isFunction)
         {
-            Name = name;
-            FullName = "'" + name + "' " + owner;
             IsFunction = isFunction;
         }
-
-        public string Name { get; private set; }
-
-        public string FullName { get; private set; }
 
         /// <summary>A function gets its return slot at args[0], the parameters from args[1].</summary>
         internal bool IsFunction { get; private set; }
