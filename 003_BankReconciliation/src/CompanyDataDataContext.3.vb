@@ -119,7 +119,7 @@ Partial Public Class CompanyDataDataContext
     Public Function existsBankTrxRecords(ByVal nCheckbookID As String, ByVal nCMRecordNumber As Integer, ByVal nReconum As Decimal, Optional bogus As Boolean = True) As Boolean
         Try
 
-            Dim count = (From t In TWO_BankTrxRec_WORKs Where t.CHEKBKID = nCheckbookID.Trim And t.SEQNUMBR = nCMRecordNumber And t.RECONUM = nReconum Select t.SEQNUMBR).Take(1).Count
+            Dim count = (From t In TWO_BankTrxRec_WORKs Where t.CHEKBKID = nCheckbookID.Trim And t.CMRECNUM = nCMRecordNumber And t.RECONUM = nReconum Select t.SEQNUMBR).Take(1).Count
 
 
             If count > 0 Then        'just the need to be existent.

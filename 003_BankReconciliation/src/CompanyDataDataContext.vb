@@ -74,7 +74,7 @@ Partial Public Class CompanyDataDataContext
 
                                     TWO_Tolerances_MSTRs.InsertOnSubmit(nToleranceMasterRecord)
 
-                                    If Not existsToleranceMasterFields(importid, rTT.TRXTYPESTRING.Trim, BankToleranceRecordTypes.MasterRecord) Then
+                                    If Not existsToleranceMasterFields(strItem.Trim, rTT.TRXTYPESTRING.Trim, BankToleranceRecordTypes.MasterRecord) Then
                                         Try
                                             ' Both calls below run SubmitChanges on this same
                                             ' context, so the master row queued above is written
@@ -104,7 +104,7 @@ Partial Public Class CompanyDataDataContext
                             ' This runs whether or not a master was just created. Transaction
                             ' types that already had a master still get any missing fields, and
                             ' existing sequences are skipped.
-                            If Not existsToleranceMasterFields(importid, rTT.TRXTYPESTRING.Trim, BankToleranceRecordTypes.MasterRecord) Then
+                            If Not existsToleranceMasterFields(strItem.Trim, rTT.TRXTYPESTRING.Trim, BankToleranceRecordTypes.MasterRecord) Then
                                 createToleranceMasterFields(strItem, rTT.TRXTYPESTRING.Trim, 0)
                             End If
 
@@ -181,7 +181,6 @@ Partial Public Class CompanyDataDataContext
                             ' TRX Amount 2, Document Number 3. Other import ids take theirs from
                             ' the mapping.
                             nFieldNumber = i
-                            i = CType(i + 1, Int16)
 
                         Else
 
@@ -202,6 +201,8 @@ Partial Public Class CompanyDataDataContext
                         End If
 
                     End If
+
+                    i = CType(i + 1, Int16)
 
                 Next
 

@@ -4,9 +4,10 @@ Namespace EvtaNex.[Shared]
     Public Class Common
 
         ' Steps the number at the end of a string up or down by one, keeping its zero-padded width and any
-        ' prefix: "000001" gives "000002", "V009" gives "V010".
+        ' prefix: "000001" gives "000002", "V009" gives "V010". The blanks a char column pads with are dropped.
         Public Shared Function IncrementDecrementStringValue(ByVal value As String, ByVal increment As Boolean) As String
             If value Is Nothing Then Throw New ArgumentNullException("value")
+            value = value.Trim()
             Dim digitsStart As Integer = value.Length
             While digitsStart > 0 AndAlso Char.IsDigit(value(digitsStart - 1))
                 digitsStart -= 1
