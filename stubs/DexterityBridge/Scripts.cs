@@ -31,10 +31,13 @@ namespace Microsoft.Dexterity.Bridge
                 throw new ArgumentNullException("args");
             Argument returnValue = null;
             Argument[] parameters = args;
-            if (IsFunction)
+            if (IsFunction && args.Length == 0)
             {
-                if (args.Length == 0)
-                    throw new ArgumentException("A function call needs the return value at args[0].", "args");
+                // A proxy that passes no return slot: its handlers get a return value of their own.
+                returnValue = new Argument();
+            }
+            else if (IsFunction)
+            {
                 returnValue = args[0];
                 parameters = new Argument[args.Length - 1];
                 Array.Copy(args, 1, parameters, 0, parameters.Length);
@@ -96,11 +99,11 @@ namespace Microsoft.Dexterity.Bridge
             WrappedScript.Detach(this, handler);
         }
 
-        /// <summary>An argument for a field: bound to it when anchored, its value otherwise, missing when null.</summary>
+        /// <summary>An argument for a field: bound to it when anchored, its value otherwise, missing (with T's default) when null.</summary>
         protected Argument PrimitiveToArgument<T>(FieldReadOnly<T> field)
         {
             if (field == null)
-                return new MissingArgument();
+                return new MissingArgument { Value = default(T) };
             Argument argument = new Argument();
             if (field.IsAnchored)
             {

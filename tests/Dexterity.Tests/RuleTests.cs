@@ -42,6 +42,27 @@ namespace Dexterity.Tests
             {
                 print.InvokeBeforeOriginal -= handler;
             }
+
+            RwReplaceAllFunction replaceAll = EzBankReconciliation.Functions.RwReplaceAll;
+            RwReplaceAllFunction.InvokeEventHandler replace = (s, e) => e.result = e.inParam1.Replace(e.inParam2, e.inParam3);
+            EcrUserAccessForm.FnUserInRoleFunction userInRole = EzBankReconciliation.Forms.EcrUserAccess.Functions.FnUserInRole;
+            int ran = 0;
+            EcrUserAccessForm.FnUserInRoleFunction.InvokeEventHandler count = (s, e) => ran++;
+            replaceAll.InvokeBeforeOriginal += replace;
+            userInRole.InvokeBeforeOriginal += count;
+            userInRole.InvokeAfterOriginal += count;
+            try
+            {
+                Assert.Equal("a+b+c+d", replaceAll.Invoke("a-b-c-d", "-", "+"));
+                userInRole.Invoke();
+                Assert.Equal(2, ran);
+            }
+            finally
+            {
+                replaceAll.InvokeBeforeOriginal -= replace;
+                userInRole.InvokeBeforeOriginal -= count;
+                userInRole.InvokeAfterOriginal -= count;
+            }
         }
 
         [Fact]
@@ -99,6 +120,19 @@ namespace Dexterity.Tests
             finally
             {
                 acctStr.InvokeBeforeOriginal -= handler;
+            }
+
+            TwoXCommonObjectsForm.FnGetNextSequenceFunction nextSequence = EzBankReconciliation.Forms.TwoXCommonObjects.Functions.FnGetNextSequence;
+            TwoXCommonObjectsForm.FnGetNextSequenceFunction.InvokeEventHandler increment = (s, e) => e.result = 100 + e.inOptionalParam5;
+            nextSequence.InvokeBeforeOriginal += increment;
+            try
+            {
+                short result;
+                Assert.Equal(100, nextSequence.Invoke("TWO_Table", "SEQNUMBR", "", 1, null, out result));
+            }
+            finally
+            {
+                nextSequence.InvokeBeforeOriginal -= increment;
             }
         }
 

@@ -126,7 +126,7 @@ Description:	The SINGLE occurance of NReplaceMe (ncReplaceMe) will be REPLACED w
 		public string Invoke(Microsoft.Dexterity.Bridge.FieldReadOnly<string> NString, Microsoft.Dexterity.Bridge.FieldReadOnly<string> NReplaceMe, Microsoft.Dexterity.Bridge.FieldReadOnly<string> NReplacedWith)
 		{
 			Microsoft.Dexterity.Bridge.Argument[] args = new Microsoft.Dexterity.Bridge.Argument[4];
-			Microsoft.Dexterity.Bridge.Field<string> SString = ((Microsoft.Dexterity.Bridge.Field<string>)(null));
+			Microsoft.Dexterity.Bridge.Field<string> SString = ((string)(null));
 			args[0] = base.PrimitiveToArgument<string>(SString);
 			args[1] = base.PrimitiveToArgument<string>(NString);
 			args[2] = base.PrimitiveToArgument<string>(NReplaceMe);

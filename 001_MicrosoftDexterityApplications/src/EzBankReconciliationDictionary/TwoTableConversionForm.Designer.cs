@@ -646,7 +646,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 			    ref Field< System.Int16> Lb2, 
 			    ref Field< System.Boolean> BHandlePassword)
 			{	Argument[] args = new Argument[4];
-				Field<System.String> tFieldList = (Field<System.String>) null;
+				Field<System.String> tFieldList = (System.String) null;
 				args[0] = PrimitiveToArgument(tFieldList);
 				args[1] = PrimitiveToArgument(Lb);
 				args[2] = PrimitiveToArgument(Lb2);
@@ -778,7 +778,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 			    FieldReadOnly<string> Tablename, 
 			    FieldReadOnly<System.Int16> DictId)
 			{	Argument[] args = new Argument[3];
-				Field<System.String> DBname = (Field<System.String>) null;
+				Field<System.String> DBname = (System.String) null;
 				args[0] = PrimitiveToArgument(DBname);
 				args[1] = PrimitiveToArgument(Tablename);
 				args[2] = PrimitiveToArgument(DictId);
