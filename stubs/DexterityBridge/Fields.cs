@@ -117,9 +117,10 @@ namespace Microsoft.Dexterity.Bridge
             return new FieldReadWrite<T>(value, null);
         }
 
+        /// <summary>An omitted (null) field gives T's default, as an omitted optional parameter does.</summary>
         public static implicit operator T(Field<T> field)
         {
-            return field.Value;
+            return field == null ? default(T) : field.Value;
         }
 
         public static explicit operator Field<T>(FieldHandle handle)

@@ -134,6 +134,23 @@ namespace Dexterity.Tests
             {
                 nextSequence.InvokeBeforeOriginal -= increment;
             }
+
+            TwoXCommonObjectsForm.FnExecSqlWithReturnFunction execSql = EzBankReconciliation.Forms.TwoXCommonObjects.Functions.FnExecSqlWithReturn;
+            TwoXCommonObjectsForm.FnExecSqlWithReturnFunction.InvokeEventHandler answer = (s, e) => { e.inoutOptionalParam5 = "CM0001"; e.result = 1; };
+            execSql.InvokeBeforeOriginal += answer;
+            try
+            {
+                string sql = "select 1", text = null;
+                short? integer = null;
+                decimal? currency = null;
+                DateTime? date = null;
+                Assert.Equal(1, execSql.Invoke("TWO05", ref sql, 1, 1, ref text, ref integer, ref currency, ref date));
+                Assert.Equal("CM0001", text);
+            }
+            finally
+            {
+                execSql.InvokeBeforeOriginal -= answer;
+            }
         }
 
         [Fact]

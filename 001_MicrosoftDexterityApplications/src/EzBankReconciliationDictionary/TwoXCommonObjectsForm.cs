@@ -2091,19 +2091,19 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
                 arguments[7] = PrimitiveToArgument(NReturnCurrency);
                 arguments[8] = PrimitiveToArgument(NReturnDate);
                 WrappedScript.Invoke(arguments);
-                if ((NReturnDate.IsAnchored == false))
+                if (((NReturnDate != null) && (NReturnDate.IsAnchored == false)))
                 {
                     NReturnDate.Value = ((System.DateTime)(arguments[8].Value));
                 }
-                if ((NReturnCurrency.IsAnchored == false))
+                if (((NReturnCurrency != null) && (NReturnCurrency.IsAnchored == false)))
                 {
                     NReturnCurrency.Value = ((decimal)(arguments[7].Value));
                 }
-                if ((NReturnInteger.IsAnchored == false))
+                if (((NReturnInteger != null) && (NReturnInteger.IsAnchored == false)))
                 {
                     NReturnInteger.Value = ((short)(arguments[6].Value));
                 }
-                if ((NReturnString.IsAnchored == false))
+                if (((NReturnString != null) && (NReturnString.IsAnchored == false)))
                 {
                     NReturnString.Value = ((string)(arguments[5].Value));
                 }

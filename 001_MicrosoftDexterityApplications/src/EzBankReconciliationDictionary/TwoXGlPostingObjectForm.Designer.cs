@@ -1085,7 +1085,7 @@ namespace Microsoft.Dexterity.Applications.EzBankReconciliationDictionary
 				args[33] = this.PrimitiveToArgument(NoJeSequence);
 				args[34] = this.PrimitiveToArgument(NJournalEntry);
 				WrappedScript.Invoke(args, global::Microsoft.Dexterity.Bridge.InvokeOptions.None);
-				if (!NJournalEntry.IsAnchored) {NJournalEntry.Value = (int)(args[34].Value);}
+				if (NJournalEntry != null && !NJournalEntry.IsAnchored) {NJournalEntry.Value = (int)(args[34].Value);}
 				if (!NoJeSequence.IsAnchored) {NoJeSequence.Value = (decimal)(args[33].Value);}
 				if (!IResult.IsAnchored) {IResult.Value = (short)(args[0].Value);}
 				return IResult;
