@@ -101,6 +101,17 @@ namespace FileFormatter.Tests
 
 			Assert.Null(im.Translations);
 			Assert.Empty(im.ExcludedTypes);
+
+			im = Schema(c =>
+			{
+				c.Descendants("Translations").Remove();
+				c.Element("TrxAmountColumn").SetAttributeValue("Enabled", null);
+				c.Descendants("ExcludedTypes").Single().SetAttributeValue("Enabled", null);
+			}).GetConfigProperties();
+
+			Assert.Null(im.Translations);
+			Assert.Empty(im.ExcludedTypes);
+			Assert.False(im.SimpleTypeUsed || im.ComplexTypeUsed);
 		}
 
 		[Fact]

@@ -134,7 +134,8 @@ namespace ezBankRecFileFormatter.BAL
 
         public static  bool  ExistsTranslations(this ConfigFileInfo configfile)
             {
-                if (configfile.GetConfigInfo(Messages.TrxTypeTag, Messages.TranslationsTag).Attributes(Messages.EnabledTag).SingleOrDefault().Value.BlankToZero().ToBool() == true)
+                System.Xml.Linq.XAttribute enabled = configfile.GetConfigInfo(Messages.TrxTypeTag, Messages.TranslationsTag).Attributes(Messages.EnabledTag).SingleOrDefault();
+                if (enabled != null && enabled.Value.BlankToZero().ToBool() == true)
                    return true;
                 else 
                    return false;
@@ -145,7 +146,8 @@ namespace ezBankRecFileFormatter.BAL
             IEnumerable<System.Xml.Linq.XElement> Excludes = configfile.GetConfigInfo(Messages.ConfigTag, Messages.TrxTypeTag);
             if (Excludes.SingleOrDefault().IsNull(Messages.ExcludedTypesTag) == false)
                 {
-                     if (Excludes.Elements(Messages.ExcludedTypesTag).SingleOrDefault().Attributes(Messages.EnabledTag).SingleOrDefault().Value.BlankToZero().ToBool() == true)
+                     System.Xml.Linq.XAttribute enabled = Excludes.Elements(Messages.ExcludedTypesTag).SingleOrDefault().Attributes(Messages.EnabledTag).SingleOrDefault();
+                     if (enabled != null && enabled.Value.BlankToZero().ToBool() == true)
                          return true;
                      else
                          return false;
@@ -224,7 +226,8 @@ namespace ezBankRecFileFormatter.BAL
         public static  bool   IsSingleColumnAmountEnabled(this ConfigFileInfo configfile)
             {
  
-                if (configfile.GetConfigInfo(Messages.ConfigTag, Messages.TrxAmountColumnTag).Attributes(Messages.EnabledTag).SingleOrDefault().Value.BlankToZero().ToBool() == true)
+                System.Xml.Linq.XAttribute enabled = configfile.GetConfigInfo(Messages.ConfigTag, Messages.TrxAmountColumnTag).Attributes(Messages.EnabledTag).SingleOrDefault();
+                if (enabled != null && enabled.Value.BlankToZero().ToBool() == true)
                    return true;
                 else
                    return false;
