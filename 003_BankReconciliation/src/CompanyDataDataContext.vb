@@ -185,10 +185,10 @@ Partial Public Class CompanyDataDataContext
                         Else
 
                             '22200 = tbankreccmapping is the TYPE value for the map
-                            getMappingFields(nImportID, 22200).TryGetValue(strItem.Trim, strFieldName)
+                            getMappingFields(nImportID, ddlImportTypes.tBankRecCMMapping).TryGetValue(strItem.Trim, strFieldName)
 
                             'this is how to get file mapped colums
-                            getImportIDVirtualFieldsDic(nImportID, 22200).TryGetValue(strFieldName, nFieldNumber)
+                            getImportIDVirtualFieldsDic(nImportID, ddlImportTypes.tBankRecCMMapping).TryGetValue(strFieldName, nFieldNumber)
 
                         End If
 
