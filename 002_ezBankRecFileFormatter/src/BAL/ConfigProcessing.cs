@@ -134,8 +134,7 @@ namespace ezBankRecFileFormatter.BAL
 
         public static  bool  ExistsTranslations(this ConfigFileInfo configfile)
             {
-                System.Xml.Linq.XAttribute enabled = configfile.GetConfigInfo(Messages.TrxTypeTag, Messages.TranslationsTag).Attributes(Messages.EnabledTag).SingleOrDefault();
-                if (enabled != null && enabled.Value.BlankToZero().ToBool() == true)
+                if (configfile.GetConfigInfo(configfile.GetConfigInfo(Messages.TrxTypeTag), Messages.TranslationsTag, Messages.EnabledTag).BlankToZero().ToBool() == true)
                    return true;
                 else 
                    return false;
@@ -146,8 +145,7 @@ namespace ezBankRecFileFormatter.BAL
             IEnumerable<System.Xml.Linq.XElement> Excludes = configfile.GetConfigInfo(Messages.ConfigTag, Messages.TrxTypeTag);
             if (Excludes.SingleOrDefault().IsNull(Messages.ExcludedTypesTag) == false)
                 {
-                     System.Xml.Linq.XAttribute enabled = Excludes.Elements(Messages.ExcludedTypesTag).SingleOrDefault().Attributes(Messages.EnabledTag).SingleOrDefault();
-                     if (enabled != null && enabled.Value.BlankToZero().ToBool() == true)
+                     if (configfile.GetConfigInfo(Excludes, Messages.ExcludedTypesTag, Messages.EnabledTag).BlankToZero().ToBool() == true)
                          return true;
                      else
                          return false;
@@ -226,8 +224,7 @@ namespace ezBankRecFileFormatter.BAL
         public static  bool   IsSingleColumnAmountEnabled(this ConfigFileInfo configfile)
             {
  
-                System.Xml.Linq.XAttribute enabled = configfile.GetConfigInfo(Messages.ConfigTag, Messages.TrxAmountColumnTag).Attributes(Messages.EnabledTag).SingleOrDefault();
-                if (enabled != null && enabled.Value.BlankToZero().ToBool() == true)
+                if (configfile.GetConfigInfo(configfile.GetConfigInfo(Messages.ConfigTag), Messages.TrxAmountColumnTag, Messages.EnabledTag).BlankToZero().ToBool() == true)
                    return true;
                 else
                    return false;
