@@ -98,10 +98,13 @@ Partial Public Class CompanyDataDataContext
 
     Public Function getLinkRecords(ByVal nLinkID As Integer, ByVal nReconum As Decimal) As IEnumerable(Of TWO_BankTrxMatching_TEMP)
         Try
-            If (existsLinkRecords(nLinkID)) Then
-                ' The existence check above tests only the link. A link with no rows for this
-                ' reconciliation therefore returns an empty sequence instead of raising
-                ' DataException.
+            If ((From l In TWO_BankTrxMatching_TEMPs
+                 Where l.LinkID = nLinkID And _
+                         l.RECONUM = nReconum
+                 Select l.LinkID).Take(1).Count > 0) Then
+                ' The existence check above tests the link within this reconciliation, so a
+                ' link with no rows for it raises DataException instead of returning an
+                ' empty sequence.
                 Dim recs = From l In TWO_BankTrxMatching_TEMPs
                             Where l.LinkID = nLinkID And _
                                     l.RECONUM = nReconum
