@@ -86,7 +86,7 @@ Partial Public Class CompanyDataDataContext
 
     Public Function getCheckBookTransactions(ByVal nCheckBookID As String, ByVal nRecond As ReconciledState) As IEnumerable(Of CM20200)
         Try
-            If (existsCheckbookTransactions(nCheckBookID.Trim)) Then
+            If (From r In CM20200s Where (r.CHEKBKID = nCheckBookID.Trim) And (r.Recond = nRecond) And (r.VOIDED = 0)).Take(1).Count > 0 Then
                 Return (From r In CM20200s Where (r.CHEKBKID = nCheckBookID.Trim) And (r.Recond = nRecond) And (r.VOIDED = 0))
             Else
                 Throw New DataException("Recordset would result in empty recordset")
@@ -101,7 +101,7 @@ Partial Public Class CompanyDataDataContext
 
     Public Function getCheckBookTransactions(ByVal nCheckBookID As String, ByVal nReconNum As Decimal) As IEnumerable(Of CM20200)
         Try
-            If (existsCheckbookTransactions(nCheckBookID.Trim)) Then
+            If (existsCheckbookTransactions(nCheckBookID.Trim, nReconNum)) Then
                 Return (From r In CM20200s Where (r.CHEKBKID = nCheckBookID.Trim) And (r.RECONUM = nReconNum) And (r.VOIDED = 0))
             Else
                 Throw New DataException("Recordset would result in empty recordset")

@@ -43,6 +43,8 @@ Public Class CashManagementTests
             Assert.Equal("ACME Supplies", db.getCM20200PaidToRcvdFrom(101D).Trim)
             Assert.Throws(Of DataException)(Sub() db.getCM20200PaidToRcvdFrom(999D))
             Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("THIRD"))
+            Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("SECOND", ReconciledState.Reconciled))
+            Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("FIRST", 2D))
         End Using
     End Sub
 
