@@ -34,7 +34,7 @@ Partial Public Class CompanyDataDataContext
                 Dim Virt_FieldNam As String = String.Empty
                 For Each f In NM_Fields
                     Virt_FieldNam = (From v In TWO_Virtual_Tables_Fields Where v.SEQNUMBR = f.Field_Number And v.ALIASNAME = ImportHDR.DTAPTHNM Select v.FIELDNAM).SingleOrDefault
-                    dDictionary.Add(f.FieldName.Trim, Virt_FieldNam.Trim)
+                    If Virt_FieldNam IsNot Nothing Then dDictionary.Add(f.FieldName.Trim, Virt_FieldNam.Trim)
                 Next
 
                 Return dDictionary

@@ -35,10 +35,13 @@ Public Class SetupTests
 
     <Fact>
     Public Sub ImportTemplate_AnswersForAnUnknownImportOrTable()
+        ' A mapped field number with no virtual table field is left out of the mapping.
+        Insert("TWO_Import_MSTR", "Import_ID, RCRDTYPE, FieldName, Field_Physical_Name, Field_Number", {"BANK2", 22200, "Check Number", "CHEKNMBR", 12})
         Using db = NewContext()
             Assert.Throws(Of ApplicationException)(Sub() db.getImportIDVirtualTable("NONE", 22200))
             Assert.Empty(db.getImportIDVirtualFieldsDic("NONE", 22200))
             Assert.Empty(db.getMappingFields("BANK2", 1))
+            Assert.Equal("Reference", db.getMappingFields("BANK2", 22200)("Document Number"))
             Assert.Empty(db.getVirtualTableFieldList("VT_NONE"))
             Assert.False(db.existsVirtualTableFields("VT_NONE"))
             Assert.Null(db.getImportIDs(CType(1, ddlImportTypes)))
