@@ -15,7 +15,7 @@ Partial Public Class CompanyDataDataContext
 
     Function getCheckBookTransactions(ByVal nCheckBookID As String, ByVal nCMRecnum As Integer, ByVal nReconciled As Short) As IEnumerable(Of CM20200)
         Try
-            If Me.existsCheckbookTransactions(nCheckBookID.Trim) Then
+            If Me.existsCheckbookTransactions(nCheckBookID.Trim, nCMRecnum, nReconciled) Then
                 Return From r In Me.CM20200s
                Where r.CHEKBKID = nCheckBookID.Trim And r.CMRECNUM = nCMRecnum And
                    r.Recond = nReconciled And r.VOIDED = 0

@@ -45,6 +45,7 @@ Public Class CashManagementTests
             Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("THIRD"))
             Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("SECOND", ReconciledState.Reconciled))
             Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("FIRST", 2D))
+            Assert.Throws(Of DataException)(Sub() db.getCheckBookTransactions("FIRST", 101, 0S))
         End Using
     End Sub
 
