@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 22 and 23: the reconciliation-in-progress lock and the bank report definitions.
+' The reconciliation-in-progress lock and the bank report definitions.
 Public Class ActivityAndReportTests
 
     Public Sub New()

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 12-14: bank transaction types, bank import work records and import history.
+' Bank transaction types, bank import work records and import history.
 Public Class BankImportTests
 
     Public Sub New()

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 18, 19 and 25 (document number): checkbook, cash management and GL account lookups.
+' Checkbook, cash management and GL account lookups, and the next reconciliation document number.
 Public Class CashManagementTests
 
     Public Sub New()

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 24 and 25 (note index): functional currency, company id and the system database's note index.
+' Functional currency, company id and the system database's note index.
 Public Class CompanyTests
 
     Public Sub New()

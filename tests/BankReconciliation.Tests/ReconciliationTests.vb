@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 15-17: reconciliation work records, reconciliation history and matching link records.
+' Reconciliation work records, reconciliation history and matching link records.
 Public Class ReconciliationTests
 
     Public Sub New()

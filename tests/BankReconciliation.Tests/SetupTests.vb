@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Jobs 20 and 21: import templates, virtual tables and field mappings; window settings.
+' Import templates, virtual tables and field mappings; window settings.
 Public Class SetupTests
 
     Public Sub New()

@@ -1,6 +1,6 @@
 Imports Xunit
 
-' Job 11: tolerance setup for import ids, and the tolerance lookups.
+' Tolerance setup for import ids, and the tolerance lookups.
 Public Class ToleranceSetupTests
 
     Private Const MasterColumns As String = "TRXTYPESTRING, INT_BankDaysTolerance, DLR_BankAmountTolerance, Bank_String_Match, Bank_Matching_Rank, Bank_Matching_Rank_Date, Bank_Matching_Rank_Numer"

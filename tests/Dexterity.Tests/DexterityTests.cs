@@ -15,7 +15,7 @@ namespace Dexterity.Tests
         private static DictionaryRoot Host { get { return new DictionaryRoot(7096, false); } }
 
         [Fact]
-        public void Job1_ContainerReachesEachResourceUnderItsDexterityNameInProduct7096()
+        public void ContainerReachesEachResourceUnderItsDexterityNameInProduct7096()
         {
             FieldReadWrite<string> importId = EzBankReconciliation.Tables.TwoBankTrxRecWork.ImportId;
             Assert.Equal(7096, importId.Dictionary.ProductId);
@@ -43,7 +43,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job2_TableProxyFieldsAreBoundToTheirTableAndColumn()
+        public void TableProxyFieldsAreBoundToTheirTableAndColumn()
         {
             TwoBankRecTransactionTypesTable types = EzBankReconciliation.Tables.TwoBankRecTransactionTypes;
             types.TransactionTypeString.Value = "DEP";
@@ -56,7 +56,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job3_WindowFieldsKeepTheirValueAndRaiseChange()
+        public void WindowFieldsKeepTheirValueAndRaiseChange()
         {
             TwoProgressForm.TwoProgressWindow window = EzBankReconciliation.Forms.TwoProgress.TwoProgress;
             List<object> senders = new List<object>();
@@ -76,7 +76,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job4_ScrollingWindowLineEventsAndIsChanged()
+        public void ScrollingWindowLineEventsAndIsChanged()
         {
             TwoCrystalReportsLookupForm.TwoCrystalReportsLookupScrollScrollingWindow scroll =
                 EzBankReconciliation.Forms.TwoCrystalReportsLookup.TwoCrystalReportsLookup.TwoCrystalReportsLookupScroll;
@@ -107,7 +107,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job5_ProcedureHandlersGetTypedArgumentsAndSetOutArguments()
+        public void ProcedureHandlersGetTypedArgumentsAndSetOutArguments()
         {
             TwoBankRecTransactionTypesForm form = EzBankReconciliation.Forms.TwoBankRecTransactionTypes;
             TwoBankRecTransactionTypesForm.SaveRecordProcedure save = form.Procedures.SaveRecord;
@@ -142,7 +142,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job6_FunctionReturnsTheResultItsHandlersSet()
+        public void FunctionReturnsTheResultItsHandlersSet()
         {
             FnConvToDateFunction convToDate = EzBankReconciliation.Functions.FnConvToDate;
             FnConvToDateFunction.InvokeEventHandler before = (s, e) => e.result = DateTime.ParseExact(e.inoutParam1, e.inParam2, null);
@@ -162,7 +162,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job7_AnchoredCompositeShapesShareOneValueAndRaiseChange()
+        public void AnchoredCompositeShapesShareOneValueAndRaiseChange()
         {
             CompositeField field = (CompositeField)Host.Forms["Composite_Test"].Windows["Composite_Test"].Fields["SMTP Settings"];
             SmtPobjCompositeWithEvents withEvents = new SmtPobjCompositeWithEvents(field);
@@ -193,7 +193,7 @@ namespace Dexterity.Tests
         }
 
         [Fact]
-        public void Job8_CommandFormExposesItsCommands()
+        public void CommandFormExposesItsCommands()
         {
             CommandsTwoForm.FormCommands commands = EzBankReconciliation.Forms.CommandsTwo.Commands;
             Assert.Same(Host.Forms["commands_TWO"].Commands["Registration"], commands.Registration);

@@ -11,7 +11,7 @@ using Xunit;
 
 namespace FileFormatter.Tests
 {
-	// Jobs 9 and 10: the shipped schema file loaded into mappings, and bank files formatted through ProcessFiles.FileProcessor.
+	// The shipped schema file loaded into mappings, and bank files formatted through ProcessFiles.FileProcessor.
 	public class FileFormatterTests : IDisposable
 	{
 		private const string Header = "Type\tDocumentNumber\tTrxDate\tDepositAmount\tPaymentAmount\tDescription";
